@@ -400,7 +400,7 @@ Public Class frmMain
             Display_Value = Register
             ' Decimal entry is switched off once no point remains, so 12.5 backspaced to 12 takes
             ' the next digit as 123.
-            If InStr(1, Register, ".") = 0 Then
+            If InStr(1, CStr(Register), ".") = 0 Then
                 Decimal_Point = 0
             End If
 
