@@ -18,6 +18,12 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub BuildPutsDocPdfBesideTheProgramForFileHelp()
+        Dim doc = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(frmMain).Assembly.CodeBase).LocalPath), "Doc.pdf")
+        Assert.StartsWith("%PDF", IO.File.ReadAllText(doc))
+    End Sub
+
+    <Fact>
     Public Sub SevenPlusOneShowsEight()
         Using form = ShownForm()
             Press(form, "7", "+", "1", "=")
