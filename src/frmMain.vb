@@ -564,19 +564,18 @@ Public Class frmMain
         Mem_Value3 = CStr(0)
         Mem_Value4 = CStr(0)
         Mem_Value5 = CStr(0)
-        ' Names are assigned in reverse and written to the labels in reverse, so each label shows
-        ' its own slot number again.
-        Mem_String1 = "Memory 5"
-        Mem_String2 = "Memory 4"
+        ' Each memory gets its own name back, so each label shows its own slot number again.
+        Mem_String1 = "Memory 1"
+        Mem_String2 = "Memory 2"
         Mem_String3 = "Memory 3"
-        Mem_String4 = "Memory 2"
-        Mem_String5 = "Memory 1"
+        Mem_String4 = "Memory 4"
+        Mem_String5 = "Memory 5"
         Label1.Text = CStr(Register)
-        Label6.Text = Mem_String1 & ":" & Mem_Value1
-        Label5.Text = Mem_String2 & ":" & Mem_Value2
+        Label2.Text = Mem_String1 & ":" & Mem_Value1
+        Label3.Text = Mem_String2 & ":" & Mem_Value2
         Label4.Text = Mem_String3 & ":" & Mem_Value3
-        Label3.Text = Mem_String4 & ":" & Mem_Value4
-        Label2.Text = Mem_String5 & ":" & Mem_Value5
+        Label5.Text = Mem_String4 & ":" & Mem_Value4
+        Label6.Text = Mem_String5 & ":" & Mem_Value5
     End Sub
     ''' <summary>
     ''' First press clears only the typed number and keeps the pending operation. A press when the
