@@ -50,4 +50,35 @@ Public Module FormDriver
         Return True
     End Function
 
+    ''' <summary>
+    ''' Runs the form as the program does, in Application.Run, and types each step's keys into it
+    ''' with xdotool; once they are handled, reads the step's label. Message boxes are closed.
+    ''' </summary>
+    Public Function LabelsAfterKeys(form As frmMain, steps As (Keys As String, Label As String)(), messages As List(Of String)) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim done = 0
+        Using stepper As New Timer With {.Interval = 150}
+            AddHandler stepper.Tick,
+                Sub()
+                    If CloseMessageBox(messages) Then Return
+                    If done > 0 Then seen.Add(LabelText(form, steps(done - 1).Label))
+                    If done = steps.Length Then
+                        stepper.Stop()
+                        form.Close()
+                        Return
+                    End If
+                    ' The wait starts again once xdotool is done, so that its keys are handled before the next tick.
+                    stepper.Stop()
+                    Using xdotool = Diagnostics.Process.Start("xdotool", "windowfocus --sync " & form.Handle.ToString() & " key " & steps(done).Keys)
+                        xdotool.WaitForExit()
+                    End Using
+                    done += 1
+                    stepper.Start()
+                End Sub
+            stepper.Start()
+            Application.Run(form)
+        End Using
+        Return seen
+    End Function
+
 End Module
