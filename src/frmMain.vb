@@ -26,7 +26,8 @@ Public Class frmMain
     ''' </summary>
     Public Register As Double = 0
     ''' <summary>
-    ''' When 1, the next digit goes after the decimal point.
+    ''' From 1, the next digit goes after the decimal point. Each 1 above that counts a zero typed
+    ''' after the point, which the Double in Register drops.
     ''' </summary>
     Public Decimal_Point As Integer = 0
     ''' <summary>
@@ -34,6 +35,10 @@ Public Class frmMain
     ''' appending.
     ''' </summary>
     Public Finish As Integer = 0
+    ''' <summary>
+    ''' 1 from an operator press until a number is entered, so that a second operator in a row only
+    ''' replaces the pending one.
+    ''' </summary>
     Public New_Op As Integer = 0
     ''' <summary>
     ''' Pending operator codes: 0 none, 1 add, 2 subtract, 3 multiply, 4 divide, 5 dist, 9 power.
@@ -191,16 +196,17 @@ Public Class frmMain
 
     ''' <summary>
     ''' Operator pattern shared by -, *, /, dist and x^y: with nothing pending the typed number
-    ''' becomes the running result, otherwise the pending operator is applied first. Finish then
-    ''' makes the next digit start the second operand.
+    ''' becomes the running result, otherwise the pending operator is applied first, unless no number
+    ''' was entered since it. Finish then makes the next digit start the second operand.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim X As Integer
         X = Button22.Focus
-        If (Old_Op = 0) Then Work_Register = Register Else DoOp(Register, Work_Register, Old_Op, 1)
+        If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 1)
 
         Finish = 1
         Old_Op = 1
+        New_Op = 1
 
 
     End Sub
@@ -215,15 +221,19 @@ Public Class frmMain
 
     ''' <summary>
     ''' Appends one digit to the typed number and returns it as a string, which callers convert back
-    ''' to Double. It changes the Finish and Decimal_Point fields.
+    ''' to Double. It changes the Finish, Decimal_Point, Doing_Circle and New_Op fields.
     ''' </summary>
     Function Update_Display(ByVal New_Digit, ByVal Register) As String
         Dim Y As Integer
         Y = Button22.Focus
 
         Dim Temp_string As String
+        ' The culture's decimal separator, which CStr writes and CDbl reads.
+        Dim Decimal_Separator As String = Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator
 
-
+        ' A digit starts the circle sequence again and gives a waiting operator its operand.
+        Doing_Circle = 0
+        New_Op = 0
         ' After a result or constant, the digit replaces the shown value instead of extending it.
         If Finish = 1 Then
             Register = 0
@@ -238,10 +248,15 @@ Public Class frmMain
         If Register < 10000000000000 Then
             ' The point is added only if the text lacks one. This prevents a second point on later
             ' digits.
-            If Decimal_Point = 1 Then
-                If InStr(1, Temp_string, ".") = 0 Then
-                    Temp_string = Temp_string & "."
+            If Decimal_Point >= 1 Then
+                ' As a Decimal the text keeps out of E notation, so 0.00001 takes a further digit.
+                Temp_string = CDec(Register)
+                If InStr(1, Temp_string, Decimal_Separator) = 0 Then
+                    Temp_string = Temp_string & Decimal_Separator
                 End If
+                ' The zeros counted in Decimal_Point go back in: 1.0 then 5 gives "1.05".
+                Temp_string = Temp_string & StrDup(Decimal_Point - 1, "0"c)
+                If New_Digit = 0 Then Decimal_Point = Decimal_Point + 1 Else Decimal_Point = 1
             End If
             Register = CDbl(Temp_string & CStr(New_Digit))
         Else
@@ -326,7 +341,14 @@ Public Class frmMain
     Private Sub Button23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button23.Click
         Dim Y As Integer
         Y = Button22.Focus
-        Decimal_Point = 1
+        ' After a result, the point starts a new number: 2 + . 5 gives 2.5.
+        If Finish = 1 Then
+            Register = 0
+            Decimal_Point = 0
+            Finish = 0
+        End If
+        ' A second point keeps the zeros counted after the first.
+        If Decimal_Point = 0 Then Decimal_Point = 1
     End Sub
     ''' <summary>
     ''' Applies the pending operator and copies the result into both registers, so a following
@@ -389,8 +411,8 @@ Public Class frmMain
             If Register > 9 Then
                 Register = Strings.Left(CStr(Register), Len(CStr(Register)) - 1)
             Else
-                ' A single character, such as 7, becomes 0 rather than empty text.
-                If Len(CStr(Register)) = 1 Then
+                ' A single digit, such as 7 or -7, becomes 0 rather than empty text or a lone minus.
+                If Len(CStr(Math.Abs(Register))) = 1 Then
                     Register = 0
                 Else
                     Register = Strings.Left(CStr(Register), Len(CStr(Register)) - 1)
@@ -399,9 +421,11 @@ Public Class frmMain
             Label1.Text = CStr(Register)
             Display_Value = Register
             ' Decimal entry is switched off once no point remains, so 12.5 backspaced to 12 takes
-            ' the next digit as 123.
-            If InStr(1, CStr(Register), ".") = 0 Then
+            ' the next digit as 123. While one remains, no zero counted after it is left.
+            If InStr(1, CStr(Register), Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator) = 0 Then
                 Decimal_Point = 0
+            Else
+                Decimal_Point = 1
             End If
 
         End If
@@ -412,6 +436,7 @@ Public Class frmMain
         Register = Register * -1
         Label1.Text = CStr(Register)
         Display_Value = Register
+        New_Op = 0
 
     End Sub
     Private Sub Button26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button26.Click
@@ -420,6 +445,7 @@ Public Class frmMain
         Register = 3.1415926535
         Label1.Text = CStr(Register)
         Display_Value = Register
+        New_Op = 0
         ' Finish makes the next digit replace pi. Decimal_Point only matters if backspace is used
         ' first.
         Decimal_Point = 1
@@ -434,35 +460,40 @@ Public Class frmMain
         Register = 1 / Display_Value
         Label1.Text = CStr(Register)
         Display_Value = Register
+        New_Op = 0
     End Sub
     Private Sub Button9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim X As Integer
         X = Button22.Focus
-        If (Old_Op = 0) Then Work_Register = Register Else DoOp(Register, Work_Register, Old_Op, 2)
+        If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 2)
         Finish = 1
         Old_Op = 2
+        New_Op = 1
     End Sub
     Private Sub Button15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button15.Click
         Dim X As Integer
         X = Button22.Focus
 
-        If (Old_Op = 0) Then Work_Register = Register Else DoOp(Register, Work_Register, Old_Op, 3)
+        If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 3)
         Finish = 1
         Old_Op = 3
+        New_Op = 1
     End Sub
     Private Sub Button21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button21.Click
         Dim X As Integer
         X = Button22.Focus
 
-        If (Old_Op = 0) Then Work_Register = Register Else DoOp(Register, Work_Register, Old_Op, 4)
+        If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 4)
         Finish = 1
         Old_Op = 4
+        New_Op = 1
     End Sub
     Private Sub Button19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button19.Click
         Dim X As Integer = Button22.Focus
         Register = Register ^ 0.5
         Label1.Text = CStr(Register)
         Display_Value = Register
+        New_Op = 0
 
     End Sub
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
@@ -472,6 +503,7 @@ Public Class frmMain
         Register = Work_Register * (Register / 100)
         Label1.Text = CStr(Register)
         Display_Value = Register
+        New_Op = 0
 
 
     End Sub
@@ -507,9 +539,10 @@ Public Class frmMain
     Private Sub Button29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button29.Click
         Dim X As Integer
         X = Button22.Focus
-        If (Old_Op = 0) Then Work_Register = Register Else DoOp(Register, Work_Register, Old_Op, 5)
+        If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 5)
         Finish = 1
         Old_Op = 5
+        New_Op = 1
     End Sub
 
     ''' <summary>
@@ -524,11 +557,13 @@ Public Class frmMain
         Register = Int(Rnd() * Display_Value) + 1
         Label1.Text = CStr(Register)
         Display_Value = Register
+        New_Op = 0
         Finish = 1
 
     End Sub
     ''' <summary>
-    ''' Clears the registers and all five memories and restores the default memory names.
+    ''' Clears the registers, the pending operator and all five memories and restores the default
+    ''' memory names.
     ''' </summary>
     Private Sub Button14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button14.Click
         Dim X As Integer
@@ -537,6 +572,8 @@ Public Class frmMain
         Register = 0
         Work_Register = 0
         Display_Value = 0
+        Old_Op = 0
+        Decimal_Point = 0
         Mem_Value1 = CStr(0)
         Mem_Value2 = CStr(0)
         Mem_Value3 = CStr(0)
@@ -594,6 +631,7 @@ Public Class frmMain
             Register = 0
             Work_Register = 0
             Old_Op = 0
+            Decimal_Point = 0
             Display_Value = 0
             Label1.Text = CStr(Register)
         End If
@@ -605,9 +643,10 @@ Public Class frmMain
         Dim X As Integer
         X = Button22.Focus
 
-        If (Old_Op = 0) Then Work_Register = Register Else DoOp(Register, Work_Register, Old_Op, 9)
+        If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 9)
         Finish = 1
         Old_Op = 9
+        New_Op = 1
 
     End Sub
     Private Sub Button59_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -641,6 +680,7 @@ Public Class frmMain
         Register = CDbl(Mem_Value5)
         Label1.Text = CStr(Register)
         Display_Value = Register
+        New_Op = 0
     End Sub
     Private Sub Button57_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button57.Click
         Dim X As Integer
@@ -658,6 +698,7 @@ Public Class frmMain
         Mem_Value5 = CStr(Register)
         Register = Temp_1
         Display_Value = Register
+        New_Op = 0
         Label6.Text = Mem_String5 & ": " & Mem_Value5
         Label1.Text = CStr(Register)
     End Sub
@@ -715,6 +756,7 @@ Public Class frmMain
         Mem_Value4 = CStr(Register)
         Register = Temp_1
         Display_Value = Register
+        New_Op = 0
         Label5.Text = Mem_String4 & ": " & Mem_Value4
         Label1.Text = CStr(Register)
     End Sub
@@ -738,6 +780,7 @@ Public Class frmMain
         Register = CDbl(Mem_Value4)
         Label1.Text = CStr(Register)
         Display_Value = Register
+        New_Op = 0
     End Sub
 
     Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click

@@ -15,6 +15,20 @@ Public Class CalculatorTests
             ' A result ends the number and its decimal entry: the next digits start a whole number.
             Press(form, "=", "5", "6")
             Assert.Equal("56", LabelText(form))
+            ' A point after an operator starts its operand, and a zero after the point stays.
+            Press(form, "+", ".", "0", "5", "=")
+            Assert.Equal("56.05", LabelText(form))
+            Press(form, "C\CA", ".", "0", "0", "0", "0", "1", "2")
+            Assert.Equal("1.2E-05", LabelText(form))
+            ' Where the culture writes a comma, the point key still enters the fraction.
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Try
+                Press(form, "C\CA", "C\CA", "1", ".", "5")
+                Assert.Equal("1,5", LabelText(form))
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
         End Using
     End Sub
 
@@ -42,6 +56,10 @@ Public Class CalculatorTests
             Assert.Equal("0", LabelText(form))
             Press(form, "4", "5", "=", "<--")
             Assert.Equal("45", LabelText(form))
+            Press(form, "C\CA", "5", "+/-", "<--")
+            Assert.Equal("0", LabelText(form))
+            Press(form, "1", ".", "2", "5", "0", "<--", "7")
+            Assert.Equal("1.27", LabelText(form))
         End Using
     End Sub
 
@@ -64,6 +82,11 @@ Public Class CalculatorTests
             Assert.Equal("5", LabelText(form))
             Press(form, "/", "2", "=")
             Assert.Equal("2.5", LabelText(form))
+            ' A second operator in a row replaces the first; a number from a key such as Pi counts.
+            Press(form, "2", "+", "-", "3", "=")
+            Assert.Equal("-1", LabelText(form))
+            Press(form, "2", "*", "Pi", "+")
+            Assert.Equal("6.283185307", LabelText(form))
         End Using
     End Sub
 
@@ -127,6 +150,9 @@ Public Class CalculatorTests
             ' An operator applied from here ends the sequence: 1 + 1 = gives radius 2.
             Press(form, "+", "1", "=", "circle")
             Assert.Equal("12.566370614", LabelText(form))
+            ' A typed number starts the sequence again.
+            Press(form, "circle", "circle", "3", "circle")
+            Assert.Equal("18.849555921", LabelText(form))
         End Using
     End Sub
 
@@ -151,6 +177,8 @@ Public Class CalculatorTests
             Assert.Equal("7", LabelText(form))
             Press(form, "+", "4", "C\CA", "C\CA", "6", "=")
             Assert.Equal("6", LabelText(form))
+            Press(form, ".", "C\CA", "5")
+            Assert.Equal("5", LabelText(form))
         End Using
     End Sub
 
@@ -166,6 +194,9 @@ Public Class CalculatorTests
             For slot = 1 To 5
                 Assert.Equal("Memory " & slot & ":0", LabelText(form, "Label" & (slot + 1)))
             Next
+            ' Reset drops the pending operator and the decimal entry too.
+            Press(form, "5", "*", ".", "2", "Reset", "3", "+", "4", "=")
+            Assert.Equal("7", LabelText(form))
         End Using
     End Sub
 
