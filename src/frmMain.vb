@@ -65,9 +65,8 @@ Public Class frmMain
     ''' KeyPreview is set on the form, so keys reach this handler before the focused button.
     ''' </summary>
     Private Sub frmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        Dim Y As Integer
         ' Focus stays on the = button, so Enter, which is not mapped below, clicks =.
-        Y = Button22.Focus
+        Button22.Focus()
         ' Shift is tested first, so Shift+5 gives percent and Shift+6 gives power rather than the
         ' digits 5 and 6. Every Shift key is marked handled, including ones not mapped here.
         If ((Control.ModifierKeys And Keys.Shift) = Keys.Shift) Then
@@ -200,8 +199,7 @@ Public Class frmMain
     ''' was entered since it. Finish then makes the next digit start the second operand.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 1)
 
         Finish = 1
@@ -224,8 +222,7 @@ Public Class frmMain
     ''' to Double. It changes the Finish, Decimal_Point, Doing_Circle and New_Op fields.
     ''' </summary>
     Function Update_Display(ByVal New_Digit, ByVal Register) As String
-        Dim Y As Integer
-        Y = Button22.Focus
+        Button22.Focus()
 
         Dim Temp_string As String
         ' The culture's decimal separator, which CStr writes and CDbl reads.
@@ -270,8 +267,7 @@ Public Class frmMain
     ''' operator.
     ''' </summary>
     Function DoOp(ByVal Register, ByVal WorkRegister, ByVal Old_Op, ByVal New_Op) As Integer
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
 
         ' Any operator ends a circle sequence, so the next circle press starts again at
         ' circumference.
@@ -339,8 +335,7 @@ Public Class frmMain
         Display_Value = Register
     End Sub
     Private Sub Button23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button23.Click
-        Dim Y As Integer
-        Y = Button22.Focus
+        Button22.Focus()
         ' After a result, the point starts a new number: 2 + . 5 gives 2.5.
         If Finish = 1 Then
             Register = 0
@@ -355,7 +350,7 @@ Public Class frmMain
     ''' operator continues from it.
     ''' </summary>
     Private Sub Button22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button22.Click
-        Dim X As Integer = Button22.Focus
+        Button22.Focus()
         If (Old_Op = 0) Then Work_Register = Register Else DoOp(Register, Work_Register, Old_Op, 0)
         Finish = 1
         Old_Op = 0
@@ -403,7 +398,7 @@ Public Class frmMain
     ''' Backspace works only while a number is being typed, never on a result.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dim X As Integer = Button22.Focus
+        Button22.Focus()
         If Finish = 0 Then
 
             ' Drops the last character of the number's text: 123 becomes 12, and 12.5 becomes
@@ -431,8 +426,7 @@ Public Class frmMain
         End If
     End Sub
     Private Sub Button27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button27.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Register = Register * -1
         Label1.Text = CStr(Register)
         Display_Value = Register
@@ -440,8 +434,7 @@ Public Class frmMain
 
     End Sub
     Private Sub Button26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button26.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Register = 3.1415926535
         Label1.Text = CStr(Register)
         Display_Value = Register
@@ -453,8 +446,7 @@ Public Class frmMain
 
     End Sub
     Private Sub Button25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button25.Click
-        Dim X As Integer
-        X = Button22.Focus()
+        Button22.Focus()
         ' Uses Display_Value, so it works on a result as well as on a typed number. With 0 the
         ' Double division yields Infinity instead of the Error shown by the divide operator.
         Register = 1 / Display_Value
@@ -463,16 +455,14 @@ Public Class frmMain
         New_Op = 0
     End Sub
     Private Sub Button9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 2)
         Finish = 1
         Old_Op = 2
         New_Op = 1
     End Sub
     Private Sub Button15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button15.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
 
         If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 3)
         Finish = 1
@@ -480,8 +470,7 @@ Public Class frmMain
         New_Op = 1
     End Sub
     Private Sub Button21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button21.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
 
         If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 4)
         Finish = 1
@@ -489,7 +478,7 @@ Public Class frmMain
         New_Op = 1
     End Sub
     Private Sub Button19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button19.Click
-        Dim X As Integer = Button22.Focus
+        Button22.Focus()
         Register = Register ^ 0.5
         Label1.Text = CStr(Register)
         Display_Value = Register
@@ -497,8 +486,7 @@ Public Class frmMain
 
     End Sub
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         ' Percent of the running result: 200 + 15 % gives 30, and = then gives 230.
         Register = Work_Register * (Register / 100)
         Label1.Text = CStr(Register)
@@ -512,7 +500,7 @@ Public Class frmMain
     ''' shown. Only Display_Value and the label change, and Register keeps the radius.
     ''' </summary>
     Private Sub Button30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button30.Click
-        Dim X As Integer = Button22.Focus
+        Button22.Focus()
 
         Doing_Circle = Doing_Circle + 1
 
@@ -537,8 +525,7 @@ Public Class frmMain
     End Sub
 
     Private Sub Button29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button29.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 5)
         Finish = 1
         Old_Op = 5
@@ -549,9 +536,8 @@ Public Class frmMain
     ''' Randomize reseeds from the timer on every press.
     ''' </summary>
     Private Sub Button28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button28.Click
-        Dim X As Integer
         Randomize()
-        X = Button22.Focus()
+        Button22.Focus()
         ' Whole number from 1 to N for a positive whole N: 6 gives 1 to 6. A value of 0 always
         ' gives 1.
         Register = Int(Rnd() * Display_Value) + 1
@@ -566,8 +552,7 @@ Public Class frmMain
     ''' memory names.
     ''' </summary>
     Private Sub Button14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button14.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Doing_Circle = 0
         Register = 0
         Work_Register = 0
@@ -594,8 +579,7 @@ Public Class frmMain
 
     End Sub
     Private Sub Button20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button20.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Mem_Value1 = CStr(0)
         Mem_Value2 = CStr(0)
         Mem_Value3 = CStr(0)
@@ -619,8 +603,7 @@ Public Class frmMain
     ''' typed number is already 0 clears everything.
     ''' </summary>
     Private Sub Button8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Doing_Circle = 0
         If Register <> 0 Then
             Register = 0
@@ -640,8 +623,7 @@ Public Class frmMain
     End Sub
 
     Private Sub Button13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button13.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
 
         If (Old_Op = 0) Then Work_Register = Register Else If (New_Op = 0) Then DoOp(Register, Work_Register, Old_Op, 9)
         Finish = 1
@@ -650,9 +632,8 @@ Public Class frmMain
 
     End Sub
     Private Sub Button59_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim X As Integer
         Dim String_Input As String
-        X = Button22.Focus
+        Button22.Focus()
 
         String_Input = InputBox("Name")
 
@@ -661,36 +642,31 @@ Public Class frmMain
         MsgBox("Only Memories 4 and 5 are active on the free version of Multi Calc Written by Jane Doe Northwind Labs 2006")
     End Sub
     Private Sub Button58_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button58.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         ' The memory is a string. + and - convert it to Double and the sum back to text: "2" plus
         ' 3 stores "5".
         Mem_Value5 = Mem_Value5 + Display_Value
         Label6.Text = Mem_String5 & ": " & Mem_Value5
     End Sub
     Private Sub Button56_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button56.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Mem_Value5 = Display_Value
         Label6.Text = Mem_String5 & ": " & Mem_Value5
     End Sub
     Private Sub Button55_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button55.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Register = CDbl(Mem_Value5)
         Label1.Text = CStr(Register)
         Display_Value = Register
         New_Op = 0
     End Sub
     Private Sub Button57_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button57.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Mem_Value5 = Mem_Value5 - Display_Value
         Label6.Text = Mem_String5 & ": " & Mem_Value5
     End Sub
     Private Sub Button54_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button54.Click
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         ' Temp_1 is also the radius held between circle presses.
         Temp_1 = CDbl(Mem_Value5)
         ' Swap stores Register, while Store uses Display_Value. They match after = because =
@@ -704,8 +680,7 @@ Public Class frmMain
     End Sub
 
     Private Sub Button6_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
 
         Register = Int(Display_Value)
         Label1.Text = CStr(Register)
@@ -734,24 +709,21 @@ Public Class frmMain
     ''' </summary>
     Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
         MsgBox("Multi Calc Written by Jane Doe Northwind Labs 2006")
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Mem_Value4 = Mem_Value4 + Display_Value
         Label5.Text = Mem_String4 & ": " & Mem_Value4
     End Sub
 
     Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
         MsgBox("Multi Calc Written by Jane Doe Northwind Labs 2006")
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Mem_Value4 = Mem_Value4 - Display_Value
         Label5.Text = Mem_String4 & ": " & Mem_Value4
     End Sub
 
     Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
         MsgBox("Multi Calc Written by Jane Doe Northwind Labs 2006")
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Temp_1 = CDbl(Mem_Value4)
         Mem_Value4 = CStr(Register)
         Register = Temp_1
@@ -767,16 +739,14 @@ Public Class frmMain
 
     Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
         MsgBox("Multi Calc Written by Jane Doe Northwind Labs 2006")
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Mem_Value4 = Display_Value
         Label5.Text = Mem_String4 & ": " & Mem_Value4
     End Sub
 
     Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
         MsgBox("Multi Calc Written by Jane Doe Northwind Labs 2006")
-        Dim X As Integer
-        X = Button22.Focus
+        Button22.Focus()
         Register = CDbl(Mem_Value4)
         Label1.Text = CStr(Register)
         Display_Value = Register
