@@ -15,11 +15,11 @@ Public Class frmMain
     Public Mem_String3 As String = "Memory 3"
     Public Mem_String4 As String = "Memory 4"
     Public Mem_String5 As String = "Memory 5"
-    Public Mem_Value1 As String = CStr(0)
-    Public Mem_Value2 As String = CStr(0)
-    Public Mem_Value3 As String = CStr(0)
-    Public Mem_Value4 As String = CStr(0)
-    Public Mem_Value5 As String = CStr(0)
+    Public Mem_Value1 As String = "0"
+    Public Mem_Value2 As String = "0"
+    Public Mem_Value3 As String = "0"
+    Public Mem_Value4 As String = "0"
+    Public Mem_Value5 As String = "0"
     ''' <summary>
     ''' Register is the number being typed, Work_Register the running result, and Display_Value what
     ''' the memory, reciprocal, rand and circle buttons read.
@@ -177,18 +177,18 @@ Public Class frmMain
         End If
     End Sub
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Register = Update_Display(CInt(7), Register)
+        Register = Update_Display(7, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Register = Update_Display(CInt(8), Register)
+        Register = Update_Display(8, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Register = Update_Display(CInt(9), Register)
+        Register = Update_Display(9, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
@@ -330,7 +330,7 @@ Public Class frmMain
         End If
     End Function
     Private Sub Button24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button24.Click
-        Register = Update_Display(CInt(0), Register)
+        Register = Update_Display(0, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
@@ -359,38 +359,38 @@ Public Class frmMain
     End Sub
 
     Private Sub Button18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button18.Click
-        Register = Update_Display(CInt(1), Register)
+        Register = Update_Display(1, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
 
     End Sub
 
     Private Sub Button17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button17.Click
-        Register = Update_Display(CInt(2), Register)
+        Register = Update_Display(2, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
 
     Private Sub Button16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button16.Click
-        Register = Update_Display(CInt(3), Register)
+        Register = Update_Display(3, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
 
     Private Sub Button12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.Click
-        Register = Update_Display(CInt(4), Register)
+        Register = Update_Display(4, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
 
     Private Sub Button11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button11.Click
-        Register = Update_Display(CInt(5), Register)
+        Register = Update_Display(5, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
 
     Private Sub Button10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button10.Click
-        Register = Update_Display(CInt(6), Register)
+        Register = Update_Display(6, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
@@ -559,11 +559,11 @@ Public Class frmMain
         Display_Value = 0
         Old_Op = 0
         Decimal_Point = 0
-        Mem_Value1 = CStr(0)
-        Mem_Value2 = CStr(0)
-        Mem_Value3 = CStr(0)
-        Mem_Value4 = CStr(0)
-        Mem_Value5 = CStr(0)
+        Mem_Value1 = "0"
+        Mem_Value2 = "0"
+        Mem_Value3 = "0"
+        Mem_Value4 = "0"
+        Mem_Value5 = "0"
         Mem_String1 = "Memory 1"
         Mem_String2 = "Memory 2"
         Mem_String3 = "Memory 3"
@@ -580,11 +580,11 @@ Public Class frmMain
     End Sub
     Private Sub Button20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button20.Click
         Button22.Focus()
-        Mem_Value1 = CStr(0)
-        Mem_Value2 = CStr(0)
-        Mem_Value3 = CStr(0)
-        Mem_Value4 = CStr(0)
-        Mem_Value5 = CStr(0)
+        Mem_Value1 = "0"
+        Mem_Value2 = "0"
+        Mem_Value3 = "0"
+        Mem_Value4 = "0"
+        Mem_Value5 = "0"
         ' Each memory gets its own name back, so each label shows its own slot number again.
         Mem_String1 = "Memory 1"
         Mem_String2 = "Memory 2"
