@@ -177,18 +177,18 @@ Public Class frmMain
         End If
     End Sub
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Register = Update_Display(7, Register)
+        Register = Append_Digit(7, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Register = Update_Display(8, Register)
+        Register = Append_Digit(8, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Register = Update_Display(9, Register)
+        Register = Append_Digit(9, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
@@ -221,7 +221,7 @@ Public Class frmMain
     ''' Appends one digit to the typed number and returns it as a string, which callers convert back
     ''' to Double. It changes the Finish, Decimal_Point, Doing_Circle and New_Op fields.
     ''' </summary>
-    Function Update_Display(ByVal New_Digit, ByVal Register) As String
+    Function Append_Digit(ByVal New_Digit, ByVal Register) As String
         Button22.Focus()
 
         Dim Temp_string As String
@@ -259,7 +259,7 @@ Public Class frmMain
         Else
             Register = CDbl(Temp_string)
         End If
-        Update_Display = CStr(Register)
+        Append_Digit = CStr(Register)
     End Function
     ''' <summary>
     ''' Applies the pending operator with the typed number as the right operand. The result goes
@@ -330,7 +330,7 @@ Public Class frmMain
         End If
     End Function
     Private Sub Button24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button24.Click
-        Register = Update_Display(0, Register)
+        Register = Append_Digit(0, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
@@ -359,38 +359,38 @@ Public Class frmMain
     End Sub
 
     Private Sub Button18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button18.Click
-        Register = Update_Display(1, Register)
+        Register = Append_Digit(1, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
 
     End Sub
 
     Private Sub Button17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button17.Click
-        Register = Update_Display(2, Register)
+        Register = Append_Digit(2, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
 
     Private Sub Button16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button16.Click
-        Register = Update_Display(3, Register)
+        Register = Append_Digit(3, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
 
     Private Sub Button12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.Click
-        Register = Update_Display(4, Register)
+        Register = Append_Digit(4, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
 
     Private Sub Button11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button11.Click
-        Register = Update_Display(5, Register)
+        Register = Append_Digit(5, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
 
     Private Sub Button10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button10.Click
-        Register = Update_Display(6, Register)
+        Register = Append_Digit(6, Register)
         Label1.Text = CStr(Register)
         Display_Value = Register
     End Sub
